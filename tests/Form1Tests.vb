@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports Pro_Pack_V3
@@ -25,6 +26,31 @@ Public Class Form1Tests
                 Assert.Equal(captions(i), form.Controls("Button" & (i + 1)).Text)
             Next
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ToolButtonsStartTheirBundledToolsFromTheProgramFolder()
+        Dim files = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "files")
+        Dim log = Path.Combine(files, "launched.log")
+        File.Delete(log)
+        Dim workingDirectory = Environment.CurrentDirectory
+        Environment.CurrentDirectory = Path.GetTempPath()
+        Try
+            Using form = MainForm()
+                form.Show()
+                Dim tools = {"chrome.exe", "HSQL.exe", "nplus.exe", "vb_web.exe"}
+                For i = 0 To 3
+                    CType(form.Controls("Button" & (i + 1)), Button).PerformClick()
+                    Dim deadline = DateTime.Now.AddSeconds(10)
+                    Do Until File.Exists(log) AndAlso File.ReadAllLines(log).Length = i + 1 OrElse DateTime.Now > deadline
+                        Threading.Thread.Sleep(50)
+                    Loop
+                    Assert.Equal(tools.Take(i + 1), File.ReadAllLines(log))
+                Next
+            End Using
+        Finally
+            Environment.CurrentDirectory = workingDirectory
+        End Try
     End Sub
 
 End Class
