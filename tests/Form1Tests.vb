@@ -30,8 +30,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ToolButtonsStartTheirBundledToolsFromTheProgramFolder()
-        Dim files = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "files")
-        Dim log = Path.Combine(files, "launched.log")
+        Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "files", "launched.log")
         File.Delete(log)
         Dim workingDirectory = Environment.CurrentDirectory
         Environment.CurrentDirectory = Path.GetTempPath()
